@@ -1034,7 +1034,7 @@ Partial Class Form1
         Me.DateBox06.Checked = False
         Me.DateBox06.Enabled = False
         Me.DateBox06.Location = New System.Drawing.Point(20, 265)
-        Me.DateBox06.MaxDate = New Date(2020, 12, 31, 0, 0, 0, 0)
+        Me.DateBox06.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
         Me.DateBox06.MinDate = New Date(1990, 1, 1, 0, 0, 0, 0)
         Me.DateBox06.Name = "DateBox06"
         Me.DateBox06.Size = New System.Drawing.Size(300, 20)
@@ -1551,7 +1551,7 @@ Partial Class Form1
         Me.DateBoxS06.Checked = False
         Me.DateBoxS06.Enabled = False
         Me.DateBoxS06.Location = New System.Drawing.Point(100, 177)
-        Me.DateBoxS06.MaxDate = New Date(2020, 12, 31, 0, 0, 0, 0)
+        Me.DateBoxS06.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
         Me.DateBoxS06.MinDate = New Date(1990, 1, 1, 0, 0, 0, 0)
         Me.DateBoxS06.Name = "DateBoxS06"
         Me.DateBoxS06.Size = New System.Drawing.Size(300, 20)
