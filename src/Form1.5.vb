@@ -359,4 +359,113 @@ Partial Public Class Form1
         xView = myData1.Tables(0).DefaultView
         xView.RowFilter = " [" & sArea & "] = '" & Replace(kPhrase, "'", "''") & "'"
     End Sub
+
+    Private Sub SearchButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchButton1.Click
+        ' ComboBox2 index 2 is "Web site"; index 1 is "Title".
+        Dim sArea As String = "aTitle"
+        If ComboBox2.SelectedIndex = 2 Then sArea = "aWeb"
+        ListViewS1.Items.Clear()
+        Try
+            If CheckBoxS1.Checked = True Then
+                xSearch(sArea, SearchBox1.Text)
+            Else
+                myData1.Tables(0).DefaultView.RowFilter = ""
+            End If
+            For Each rowV As DataRowView In myData1.Tables(0).DefaultView
+                If CheckBoxS1.Checked = True Or InStr(CStr(rowV(sArea)), SearchBox1.Text, CompareMethod.Text) > 0 Then
+                    ' The 12 columns follow the file: title, username, password, e-mail, web site,
+                    ' date, Untitled 1 to 5 and notes, the hidden ones as stored.
+                    Dim item As ListViewItem = ListViewS1.Items.Add(CStr(rowV(0)))
+                    For col As Integer = 1 To 11
+                        item.SubItems.Add(CStr(rowV(col)))
+                    Next col
+                End If
+            Next rowV
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub SearchBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SearchBox1.KeyDown
+        ' PerformClick does nothing until Timer4 enables Search.
+        If e.KeyCode = Keys.Enter Then SearchButton1.PerformClick()
+    End Sub
+
+    Private Sub ListViewS1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewS1.SelectedIndexChanged
+        If ListViewS1.SelectedItems.Count >= 1 Then
+            Dim item As ListViewItem = ListViewS1.SelectedItems(0)
+            Dim txt As String
+            Try
+                TextBoxS01.Text = item.SubItems(0).Text
+                TextBoxS02.Text = RijndaelSimple.Decrypt(item.SubItems(1).Text, "YOUR_PASSPHRASE", "YOUR_SALT", "SHA1", "2", "YOUR_16_CHAR_IV_", "256")
+                TextBoxS03.Text = RijndaelSimple.Decrypt(item.SubItems(2).Text, "YOUR_PASSPHRASE", "YOUR_SALT", "SHA1", "2", "YOUR_16_CHAR_IV_", "256")
+                TextBoxS04.Text = RijndaelSimple.Decrypt(item.SubItems(3).Text, "YOUR_PASSPHRASE", "YOUR_SALT", "SHA1", "2", "YOUR_16_CHAR_IV_", "256")
+                TextBoxS05.Text = item.SubItems(4).Text
+                TextBoxS07.Text = RijndaelSimple.Decrypt(item.SubItems(6).Text, "YOUR_PASSPHRASE", "YOUR_SALT", "SHA1", "2", "YOUR_16_CHAR_IV_", "256")
+                TextBoxS08.Text = RijndaelSimple.Decrypt(item.SubItems(7).Text, "YOUR_PASSPHRASE", "YOUR_SALT", "SHA1", "2", "YOUR_16_CHAR_IV_", "256")
+                TextBoxS09.Text = RijndaelSimple.Decrypt(item.SubItems(8).Text, "YOUR_PASSPHRASE", "YOUR_SALT", "SHA1", "2", "YOUR_16_CHAR_IV_", "256")
+                TextBoxS10.Text = RijndaelSimple.Decrypt(item.SubItems(9).Text, "YOUR_PASSPHRASE", "YOUR_SALT", "SHA1", "2", "YOUR_16_CHAR_IV_", "256")
+                TextBoxS11.Text = RijndaelSimple.Decrypt(item.SubItems(10).Text, "YOUR_PASSPHRASE", "YOUR_SALT", "SHA1", "2", "YOUR_16_CHAR_IV_", "256")
+                RTextBoxS12.Text = RijndaelSimple.Decrypt(item.SubItems(11).Text, "YOUR_PASSPHRASE", "YOUR_SALT", "SHA1", "2", "YOUR_16_CHAR_IV_", "256")
+                txt = item.SubItems(5).Text
+                If txt <> "" Then DateBoxS06.Value = CDate(StringModule1.NthField(txt, ",", 1) & " " & StringModule1.NthField(txt, ",", 2) & " " & StringModule1.NthField(txt, ",", 3))
+            Catch ex As Exception
+                xClearS()
+            End Try
+        End If
+    End Sub
+
+    Private Sub xClearS()
+        TextBoxS01.Text = ""
+        TextBoxS02.Text = ""
+        TextBoxS03.Text = ""
+        TextBoxS04.Text = ""
+        TextBoxS05.Text = ""
+        TextBoxS07.Text = ""
+        TextBoxS08.Text = ""
+        TextBoxS09.Text = ""
+        TextBoxS10.Text = ""
+        TextBoxS11.Text = ""
+        RTextBoxS12.Text = ""
+    End Sub
+
+    Private Sub TextBoxS02_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxS02.TextChanged
+        TextBoxS02a.Text = Len(TextBoxS02.Text)
+    End Sub
+
+    Private Sub TextBoxS03_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxS03.TextChanged
+        TextBoxS03a.Text = Len(TextBoxS03.Text)
+    End Sub
+
+    Private Sub CheckBoxB02s_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxB02s.CheckedChanged
+        TextBoxS02.UseSystemPasswordChar = CheckBoxB02s.Checked
+    End Sub
+
+    Private Sub CheckBoxB03s_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxB03s.CheckedChanged
+        TextBoxS03.UseSystemPasswordChar = CheckBoxB03s.Checked
+    End Sub
+
+    Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
+        ' With no hit chosen, the detail fields stand empty.
+        If ListViewS1.SelectedItems.Count = 0 Then xClearS()
+    End Sub
+
+    ''' <summary>
+    ''' Each copy button puts its field of the shown account on the clipboard: 01 to 05 are
+    ''' TextBox01 to TextBox05, 06 the date, 07 to 11 the Untitled boxes and 12 the notes.
+    ''' </summary>
+    Private Sub CopyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyButton01.Click, CopyButton02.Click, CopyButton03.Click, CopyButton04.Click, CopyButton05.Click, CopyButton06.Click, CopyButton07.Click, CopyButton08.Click, CopyButton09.Click, CopyButton10.Click, CopyButton11.Click, CopyButton12.Click
+        Dim fields() As Control = {TextBox01, TextBox02, TextBox03, TextBox04, TextBox05, DateBox06, TextBox07, TextBox08, TextBox09, TextBox10, TextBox11, RTextBox12}
+        Try
+            ' Clipboard.SetText refuses empty text; that failure is ignored.
+            My.Computer.Clipboard.SetText(fields(CInt(Strings.Right(CType(sender, Button).Name, 2)) - 1).Text)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub WebButton05_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebButton05.Click
+        Try
+            Process.Start(TextBox05.Text)
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class
