@@ -452,7 +452,7 @@ Partial Public Class Form1
                 ' Every selected row is removed, not only the current one. Timer2 enables this
                 ' button only when exactly one row is selected.
                 For Each row In DataGridView0.SelectedRows
-                    DataGridView0.Rows.Remove(row)
+                    CType(row.DataBoundItem, DataRowView).Delete()
                 Next row
                 Dim tempdatatable1 = CType(DataGridView0.DataSource, DataTable)
                 DataGridView0.EndEdit()

@@ -356,10 +356,10 @@ Public Class Form3
                 doit3 = 1
             End If
             If doit3 = 1 Then
-                ' Only the rows currently selected in DataGridView0 are removed. The category's
-                ' accounts go only if that selection holds them when this runs.
-                For Each row10 As DataGridViewRow In xAccounts.Form1.DataGridView0.SelectedRows
-                    xAccounts.Form1.DataGridView0.Rows.Remove(row10)
+                ' Choosing the category filtered DataGridView0 to its accounts, so every row it
+                ' shows is one of them.
+                For row10 As Integer = xAccounts.Form1.DataGridView0.RowCount - 1 To 0 Step -1
+                    CType(xAccounts.Form1.DataGridView0.Rows(row10).DataBoundItem, DataRowView).Delete()
                 Next
                 Dim DT24 As DataTable = DirectCast(xAccounts.Form1.DataGridView0.DataSource, DataTable)
                 xAccounts.Form1.DataGridView0.EndEdit()
