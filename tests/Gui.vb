@@ -10,6 +10,7 @@ Friend Module Gui
     Public ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "xAccountsTests" & Guid.NewGuid().ToString("N"))
     Public ReadOnly DataFolder As String = Path.Combine(Root, "BelteZo", "xAccounts")
     Public FirstLabel As String
+    Public FirstPlace As Point
     Private main As xAccounts.Form1
     Private ReadOnly gate As New Object
 
@@ -27,6 +28,7 @@ Friend Module Gui
                                         main = Forms().Form1
                                         main.Show()
                                         FirstLabel = main.Label13.Text
+                                        FirstPlace = main.Location
                                         ready.Set()
                                         Application.Run()
                                     End Sub)
@@ -56,32 +58,69 @@ Friend Module Gui
     End Sub
 
     ''' <summary>
-    ''' Runs click on the UI thread and hands the modal dialog it opens, if any, to answer there.
-    ''' Returns the dialog's title, or Nothing when click ended without one.
+    ''' Runs click on the UI thread and hands each modal dialog it opens, in turn, to the next
+    ''' answer, on that thread. Returns the titles of the dialogs answered.
     ''' </summary>
-    Public Function Dialog(click As Action, answer As Action(Of Form)) As String
+    Public Function Dialogs(click As Action, ParamArray answers() As Action(Of Form)) As List(Of String)
         Dim done As IAsyncResult = Start().BeginInvoke(click)
-        Dim title As String = Nothing
+        Dim seen As New List(Of Form)
+        Dim titles As New List(Of String)
         Dim until As Date = Date.Now.AddSeconds(10)
-        While title Is Nothing And Not done.IsCompleted And Date.Now < until
+        While titles.Count < answers.Length And Not done.IsCompleted And Date.Now < until
             Thread.Sleep(50)
-            title = Ui(Function()
-                           For Each f As Form In Application.OpenForms
-                               If f.Modal And f.Visible Then
-                                   answer(f)
-                                   Return f.Text
-                               End If
-                           Next
-                           Return Nothing
-                       End Function)
+            Dim answer As Action(Of Form) = answers(titles.Count)
+            Dim title As String = Ui(Function()
+                                         For Each f As Form In Application.OpenForms
+                                             If f.Modal And f.Visible And Not seen.Contains(f) Then
+                                                 seen.Add(f)
+                                                 Dim t As String = f.Text
+                                                 answer(f)
+                                                 Return t
+                                             End If
+                                         Next
+                                         Return Nothing
+                                     End Function)
+            If title IsNot Nothing Then titles.Add(title)
         End While
         Start().EndInvoke(done)
-        Return title
+        Return titles
+    End Function
+
+    ''' <summary>The title of the one dialog click opens, or Nothing when it opens none.</summary>
+    Public Function Dialog(click As Action, answer As Action(Of Form)) As String
+        Return Dialogs(click, answer).FirstOrDefault()
     End Function
 
     Public Function Reply(result As DialogResult) As Action(Of Form)
         Return Sub(f) f.DialogResult = result
     End Function
+
+    ''' <summary>Types text into the dialog's text box and presses its OK button.</summary>
+    Public Function TypeIn(text As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim all As New List(Of Control) From {f}
+                   Dim i As Integer = 0
+                   While i < all.Count
+                       all.AddRange(all(i).Controls.Cast(Of Control))
+                       i += 1
+                   End While
+                   all.OfType(Of TextBox).First().Text = text
+                   all.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Raises a control's event as Windows Forms does, through its protected On method.</summary>
+    Public Sub Raise(target As Control, method As String, args As EventArgs)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
+    ''' <summary>
+    ''' Runs Form1's Load again, as the next start does. Only the default Form1 can load: the file
+    ''' paths are set on it.
+    ''' </summary>
+    Public Sub NextStart()
+        Ui(Sub() Raise(Forms().Form1, "OnLoad", EventArgs.Empty))
+    End Sub
 
     ''' <summary>Adds an account through New and Form2, as a user does.</summary>
     Public Sub AddAccount(title As String, user As String, pass As String, Optional web As String = "https://site.example", Optional category As Integer = 1)
