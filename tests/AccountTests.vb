@@ -187,7 +187,10 @@ Public Class AccountTests
         Assert.Equal("30", settings.Element("WinTop").Value)
         Assert.Equal(Ui(Function() Forms().Form1.Width).ToString(), settings.Element("WinWidth").Value)
         Assert.Equal(Ui(Function() Forms().Form1.Height).ToString(), settings.Element("WinHeight").Value)
-        ' A place saved before: the next start opens there.
+        ' A place saved before: the next start, with no category list open, opens there.
+        Ui(Sub()
+               If Forms().Form1.Form3Box1.Text = "1" Then Forms().Form3.Close()
+           End Sub)
         Dim doc As XDocument = Data("Settings.xml")
         doc.Root.Element("WinLeft").Value = "55"
         doc.Root.Element("WinTop").Value = "45"

@@ -1,4 +1,5 @@
 Public Class SearchTests
+    Implements IDisposable
     Private Shared added As Boolean
 
     Public Sub New()
@@ -11,11 +12,17 @@ Public Class SearchTests
         ' Choosing the Search tab loads the accounts for it.
         Ui(Sub()
                With Forms().Form1
-                   .TabControl1.SelectedIndex = 0
-                   Raise(.TabControl1, "OnClick", EventArgs.Empty)
                    .TabControl1.SelectedIndex = 1
                    Raise(.TabControl1, "OnClick", EventArgs.Empty)
                End With
+           End Sub)
+    End Sub
+
+    ''' <summary>Back to the Accounts tab, where the other tests work.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui(Sub()
+               Forms().Form1.TabControl1.SelectedIndex = 0
+               Raise(Forms().Form1.TabControl1, "OnClick", EventArgs.Empty)
            End Sub)
     End Sub
 
