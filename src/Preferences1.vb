@@ -702,7 +702,7 @@ Public Class Preferences1
                 Dim on1 As String = CStr(u) & currentTime.Year & currentTime.Month & currentTime.Day & Environment.TickCount
 
                 ' CREATE INDVIDUAL FULL PATH
-                o = o1 & "\" & on1 & newextension
+                o = IO.Path.Combine(o1, on1 & newextension)
                 Try
                     ' LOAD FINE IMAGE AND RESCALE
                     oldImage = Nothing

@@ -109,6 +109,20 @@ Friend Module Gui
                End Sub
     End Function
 
+    ''' <summary>Brings the tab page that holds the control to the front, as a user does.</summary>
+    Public Sub Reveal(control As Control)
+        Dim c As Control = control
+        While c IsNot Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        End While
+    End Sub
+
+    Public Sub Press(button As Button)
+        Reveal(button)
+        button.PerformClick()
+    End Sub
+
     ''' <summary>Raises a control's event as Windows Forms does, through its protected On method.</summary>
     Public Sub Raise(target As Control, method As String, args As EventArgs)
         target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
