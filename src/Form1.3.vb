@@ -62,6 +62,10 @@ Partial Public Class Form1
         Me.Top = B02_Read.set0b
 
 
+        ' Round-tripping through a culture-formatted string drops the fraction of a second, so
+        ' 10:15:30.742 becomes 10:15:30.000. Set before the first account is shown, not over it.
+        DateBox06.Value = CDate(CStr(Date.Now))
+
         'Load and show accounts
         Try
             myData0.ReadXml(settingsxml2)
@@ -162,9 +166,6 @@ Partial Public Class Form1
 
         ComboBox1.SelectedIndex = 0
         ComboBox2.SelectedIndex = 0
-        ' Round-tripping through a culture-formatted string drops the fraction of a second, so
-        ' 10:15:30.742 becomes 10:15:30.000.
-        DateBox06.Value = CDate(CStr(Date.Now))
 
 
         'Hide some columns
@@ -331,6 +332,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
         Dim xmlColumns As XmlDocument = New XmlDocument()
+        xmlColumns.PreserveWhitespace = True 'an emptied SetNN stays empty
 
         Try
             ' If WinWidth or WinHeight is absent, the node is Nothing and the assignment throws;

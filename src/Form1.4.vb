@@ -11,6 +11,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_Move(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Move
         Dim settingsxml As New XmlDocument
+        settingsxml.PreserveWhitespace = True 'an emptied SetNN stays empty
         Try
             settingsxml.Load(settingsxml0)
             Dim oNode As XmlNode = settingsxml.SelectSingleNode("Data/WinLeft")
@@ -460,6 +461,7 @@ Partial Public Class Form1
                 ' The table is written after the removals so the saved file matches the grid. Any
                 ' failure here or above ends the process through End.
                 tempdatatable1.WriteXml(settingsxml2)
+                tempdatatable1.AcceptChanges() 'Mono drops two grid rows for one removal: reload them
             Catch ex As Exception
                 MsgBox("An error has occured.  " & AppTitle & " will quit itself.")
                 End

@@ -313,6 +313,7 @@ Partial Public Class Form1
             End Try
         ElseIf TabControl1.SelectedIndex = 1 Then
             Try
+                myData1.Reset()
                 myData1.ReadXml(settingsxml2)
                 DataGridView1.DataSource = myData1
                 DataGridView1.DataMember = "AppData1"

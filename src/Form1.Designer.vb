@@ -1397,6 +1397,7 @@ Partial Class Form1
         '
         'RTextBox12
         '
+        Me.RTextBox12.ContextMenuStrip = Me.ContextMenuStrip1
         Me.RTextBox12.Enabled = False
         Me.RTextBox12.Location = New System.Drawing.Point(10, 420)
         Me.RTextBox12.Name = "RTextBox12"
@@ -1499,6 +1500,7 @@ Partial Class Form1
         '
         'RTextBoxS12
         '
+        Me.RTextBoxS12.ContextMenuStrip = Me.ContextMenuStrip1
         Me.RTextBoxS12.Enabled = False
         Me.RTextBoxS12.Location = New System.Drawing.Point(101, 357)
         Me.RTextBoxS12.Name = "RTextBoxS12"

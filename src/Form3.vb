@@ -370,6 +370,7 @@ Public Class Form3
                 ' The ListView index is used as the DataTable row index. This only holds while
                 ' DataGridView3 keeps the row order copied into the list in Form3_Load.
                 DT14.Rows.RemoveAt(ListView3.SelectedItems(0).Index) 'delete row in DataGridView3
+                DT14.AcceptChanges() 'Mono drops two grid rows for one removal: reload them
                 Dim DT34 As New DataTable
                 xAccounts.Form1.DataGridView3.EndEdit()
                 DT34 = DirectCast(xAccounts.Form1.DataGridView3.DataSource, DataTable)

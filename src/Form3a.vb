@@ -114,14 +114,6 @@ Public Class Form3a
     End Sub
 
     Private Sub CloseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CloseToolStripMenuItem.Click
-        With Form1
-            .Form3Box1.Text = "0"
-            .Form3LBox1.Text = Left
-            .Form3TBox1.Text = Top
-            .Form3WBox1.Text = Width
-            .Form3HBox1.Text = Height
-        End With
-
         Close()
     End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick

@@ -187,13 +187,7 @@ Public Class Form3b
     End Sub
 
     Private Sub CloseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CloseToolStripMenuItem.Click
-        ' Closing from the menu writes the Form3 boxes. Close then raises FormClosed, which also
-        ' writes the Form3b boxes.
-        Form1.Form3Box1.Text = "0"
-        Form1.Form3LBox1.Text = Left
-        Form1.Form3TBox1.Text = Top
-        Form1.Form3WBox1.Text = Width
-        Form1.Form3HBox1.Text = Height
+        ' Close raises FormClosed, which writes the Form3b boxes.
         Close()
     End Sub
 

@@ -225,6 +225,8 @@ Public Class Preferences1
         ' With no resolver, external DTDs or entities named in the settings file are not fetched
         ' while it loads.
         cxml.XmlResolver = Nothing
+        ' Saved as loaded, so an emptied SetNN stays empty, not an indented line break (Mono).
+        cxml.PreserveWhitespace = True
         Try
             'LOADS THE SETTINGS.XML FILE AND EDIT IT
             cxml.Load(Form1.settingsxml0)
@@ -873,6 +875,7 @@ Public Class Preferences1
                 ' The list index is shifted by one because the list omits grid row 0. For example,
                 ' the first visible entry (index 0) removes table row 1.
                 ds3.Rows.RemoveAt(ListViewP1.SelectedItems(0).Index + 1)
+                ds3.AcceptChanges() 'Mono drops two grid rows for one removal: reload them
                 ' UPDATE SOURCE
                 Dim dummytable As New DataTable
                 Form1.DataGridView4.EndEdit()
@@ -1142,6 +1145,7 @@ Public Class Preferences1
                 ' Plus one for the skipped grid row 0, matching the offset used when the list was
                 ' filled.
                 ds1.Rows.RemoveAt(ListViewP2.SelectedItems(0).Index + 1)
+                ds1.AcceptChanges() 'Mono drops two grid rows for one removal: reload them
                 ' UPDATE SOURCE
                 Dim dummtable As New DataTable
                 Form1.DataGridView5.EndEdit()

@@ -49,13 +49,15 @@ Public Class AccountTests
     <Fact>
     Public Sub DeleteAsksAndRemovesTheRowFromListAndFile()
         AddAccount("Old Forum", "carol", "pw")
+        AddAccount("New Forum", "carol", "pw")
         Choose("Old Forum")
         WaitFor(Function() Forms().Form1.DeleteButton1.Enabled)
         Assert.Equal("Confirm Closing", Dialog(Sub() Forms().Form1.DeleteButton1.PerformClick(), Reply(DialogResult.No)))
         Assert.NotNull(Record("Old Forum"))
         Dialog(Sub() Forms().Form1.DeleteButton1.PerformClick(), Reply(DialogResult.Yes))
         Assert.Null(Record("Old Forum"))
-        Assert.False(Ui(Function() Forms().Form1.DataGridView0.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells(0).Value) = "Old Forum")))
+        ' The account after it stays listed.
+        Assert.Equal({"New Forum"}, Ui(Function() Forms().Form1.DataGridView0.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).Where(Function(t) t.EndsWith(" Forum")).ToArray()))
     End Sub
 
     <Fact>
@@ -173,6 +175,25 @@ Public Class AccountTests
             Thread.Sleep(50)
         End While
         Assert.True(File.Exists(marker))
+    End Sub
+
+    <Fact>
+    Public Sub TheAccountShownAtStartKeepsItsOwnDate()
+        ' The first account of the default category, dated through Edit, is the one shown at start.
+        AddAccount("Dated", "dd", "pw")
+        Ui(Sub()
+               If Forms().Form1.Form3Box1.Text = "1" Then Forms().Form3.Close()
+               Forms().Form1.CategoryButtonT.PerformClick()
+           End Sub)
+        Choose(Ui(Function() CStr(Forms().Form1.DataGridView0.Item(0, 0).Value)))
+        WaitFor(Function() Forms().Form1.EditButton1.Enabled)
+        Ui(Sub()
+               Forms().Form1.EditButton1.PerformClick()
+               Forms().Form1.DateBox06.Value = New Date(2020, 5, 17)
+               Forms().Form1.SaveButton1.PerformClick()
+           End Sub)
+        NextStart()
+        Assert.Equal({"2020-05-17", "2020,5,17"}, Ui(Function() {Forms().Form1.DateBox06.Value.ToString("yyyy-MM-dd"), Forms().Form1.SecsBox06.Text}))
     End Sub
 
     <Fact>

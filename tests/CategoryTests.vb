@@ -58,6 +58,7 @@ Public Class CategoryTests
     <Fact>
     Public Sub DeleteAsksUnlessSet12AndTakesTheCategoryAccounts()
         AddCategory("Games")
+        AddCategory("After Games")
         AddAccount("Game One", "g1", "pw", category:=Pick("Games") + 1)
         AddAccount("Game Two", "g2", "pw", category:=Pick("Games") + 1)
         Pick("Games")
@@ -75,6 +76,24 @@ Public Class CategoryTests
         Assert.DoesNotContain("Games", Categories())
         Assert.Null(Record("Game One"))
         Assert.Null(Record("Game Two"))
+        ' The category after it stays listed.
+        Assert.Contains("After Games", Ui(Function() Forms().Form3.ListView3.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()))
+    End Sub
+
+    <Fact>
+    Public Sub ClosingAddOrEditLeavesTheCategoryListOpen()
+        AddCategory("Kept Open")
+        Pick("Kept Open")
+        WaitFor(Function() Forms().Form3.EditCategoryToolStripMenuItem.Enabled)
+        Dim flags As String() = Ui(Function()
+                                       Forms().Form3.AddCategoryToolStripMenuItem.PerformClick()
+                                       Forms().Form3a.CloseToolStripMenuItem.PerformClick()
+                                       Dim afterAdd As String = Forms().Form1.Form3Box1.Text
+                                       Forms().Form3.EditCategoryToolStripMenuItem.PerformClick()
+                                       Forms().Form3b.CloseToolStripMenuItem.PerformClick()
+                                       Return {afterAdd, Forms().Form1.Form3Box1.Text}
+                                   End Function)
+        Assert.Equal({"1", "1"}, flags)
     End Sub
 
     <Fact>
@@ -94,7 +113,7 @@ Public Class CategoryTests
                                       With Forms().Form1
                                           Dim s As New List(Of String)
                                           .CategoryButtonE.PerformClick()
-                                          s.Add(.CategoryBox1.Text & "|" & .CatIndexBox1.Text)
+                                          s.Add(.CategoryBox1.Text & "|" & .CatIndexBox1.Text & "|" & .Label13.Text & "|" & CStr(.PictureBox1.Image IsNot Nothing))
                                           .CategoryButtonL.PerformClick()
                                           s.Add(.CategoryBox1.Text & "|" & .CatIndexBox1.Text)
                                           .CategoryButtonT.PerformClick()
@@ -102,12 +121,12 @@ Public Class CategoryTests
                                           .CategoryButtonL.PerformClick()
                                           s.Add(.CategoryBox1.Text & "|" & .CatIndexBox1.Text)
                                           .CategoryButtonR.PerformClick()
-                                          s.Add(.CategoryBox1.Text & "|" & .CatIndexBox1.Text & "|" & .Label13.Text & "|" & CStr(.PictureBox1.Image IsNot Nothing))
+                                          s.Add(.CategoryBox1.Text & "|" & .CatIndexBox1.Text)
                                           Return s.ToArray()
                                       End With
                                   End Function)
         Dim last As Integer = names.Length - 1
-        Assert.Equal({names(last) & "|" & last, names(last - 1) & "|" & (last - 1), "Default category|0", "Default category|0",
-                      names(1) & "|1|There is no account with " & names(1) & "|True"}, seen)
+        Assert.Equal({"Arrow B|" & last & "|There is no account with Arrow B|True", names(last - 1) & "|" & (last - 1), "Default category|0", "Default category|0",
+                      names(1) & "|1"}, seen)
     End Sub
 End Class

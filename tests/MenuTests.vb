@@ -58,6 +58,24 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub RightClickOnTheNotesOpensTheContextMenu()
+        AddAccount("Right Click", "rc", "pw")
+        Choose("Right Click")
+        WaitFor(Function() Forms().Form1.EditButton1.Enabled)
+        Dim spot As Point = Ui(Function()
+                                   Forms().Form1.EditButton1.PerformClick()
+                                   Return Forms().Form1.RTextBox12.PointToScreen(New Point(20, 20))
+                               End Function)
+        Process.Start("xdotool", "mousemove " & spot.X & " " & spot.Y & " click 3").WaitForExit()
+        WaitFor(Function() Forms().Form1.ContextMenuStrip1.Visible)
+        Assert.True(Ui(Function() Forms().Form1.ContextMenuStrip1.Visible))
+        Ui(Sub()
+               Forms().Form1.ContextMenuStrip1.Close()
+               Forms().Form1.CancelButton1.PerformClick()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EditMenuOfAChildWindow()
         Ui(Sub()
                If Forms().Form1.Form4Box1.Text <> "1" Then Forms().Form1.ShowEDiceToolStripMenuItem.PerformClick()

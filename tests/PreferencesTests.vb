@@ -32,6 +32,7 @@ Public Class PreferencesTests
                    .CheckBox02.Checked = True
                    Press(.EditButtonD1)
                    .TextBoxD2.Text = "Login & name: "
+                   .TextBoxD12.Text = ""
                    .OK_Button.PerformClick()
                End With
            End Sub)
@@ -44,7 +45,8 @@ Public Class PreferencesTests
                If Forms().Form1.Form3Box1.Text = "1" Then Forms().Form3.Close()
            End Sub)
         NextStart()
-        Assert.Equal({"Login & name: ", "Login & name: ", "Title: "}, Ui(Function() {Forms().Form1.Label2.Text, Forms().Form1.LabelS2.Text, Forms().Form1.Label1.Text}))
+        ' An emptied name reads back empty, so the default label shows.
+        Assert.Equal({"Login & name: ", "Login & name: ", "Title: ", "Notes: "}, Ui(Function() {Forms().Form1.Label2.Text, Forms().Form1.LabelS2.Text, Forms().Form1.Label1.Text, Forms().Form1.Label12.Text}))
     End Sub
 
     <Fact>
@@ -61,10 +63,13 @@ Public Class PreferencesTests
         Dialogs(Sub() Press(Forms().Preferences1.EditButtonE1), TypeIn("eve@post.example"))
         Assert.Contains("eve@post.example", Addresses())
         Assert.DoesNotContain("eve@mail.example", Addresses())
+        Dialogs(Sub() Press(Forms().Preferences1.NewButtonE1), TypeIn("carol@mail.example"))
         Pick(Ui(Function() Forms().Preferences1.ListViewP2), "eve@post.example")
         WaitFor(Function() Forms().Preferences1.DelButtonE1.Enabled)
         Assert.Equal("Confirm Closing", Dialog(Sub() Press(Forms().Preferences1.DelButtonE1), Reply(DialogResult.Yes)))
         Assert.DoesNotContain("eve@post.example", Addresses())
+        ' The address after the deleted one stays listed.
+        Assert.Contains("carol@mail.example", Ui(Function() Forms().Preferences1.ListViewP2.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()))
     End Sub
 
     <Fact>
@@ -88,13 +93,16 @@ Public Class PreferencesTests
         End Try
     End Sub
 
+    Private Sub Drop(picture As String)
+        Using b As New Bitmap(100, 50)
+            b.Save(picture, Imaging.ImageFormat.Png)
+        End Using
+        Ui(Sub() Raise(Forms().Preferences1.PictureBoxC2, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, {picture}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)))
+    End Sub
+
     <Fact>
     Public Sub DroppedPictureIsScaledListedChosenAndDeleted()
-        Dim sample As String = Path.Combine(Root, "sample.png")
-        Using b As New Bitmap(100, 50)
-            b.Save(sample, Imaging.ImageFormat.Png)
-        End Using
-        Ui(Sub() Raise(Forms().Preferences1.PictureBoxC2, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, {sample}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)))
+        Drop(Path.Combine(Root, "sample.png"))
         Dim pic As XElement = Data("AppData3.xml").Root.DescendantsAndSelf("CatPics").Last()
         Assert.Equal("sample", pic.Element("pName0").Value)
         Dim saved As String = pic.Element("pName1").Value
@@ -120,12 +128,14 @@ Public Class PreferencesTests
                                    Return Forms().Form1.PictureBox1.Image.Size
                                End Function)
         Assert.Equal(New Size(48, 24), shown)
-        ' Delete asks, then removes the record and the file.
+        ' Delete asks, then removes the record and the file; the picture after it stays listed.
+        Drop(Path.Combine(Root, "after.png"))
         Pick(Ui(Function() Forms().Preferences1.ListViewP1), "sample")
         WaitFor(Function() Forms().Preferences1.DelButtonC1.Enabled)
         Assert.Equal("Confirm Closing", Dialog(Sub() Press(Forms().Preferences1.DelButtonC1), Reply(DialogResult.Yes)))
         Assert.False(File.Exists(saved))
         Assert.DoesNotContain("sample", Data("AppData3.xml").Root.DescendantsAndSelf("pName0").Select(Function(p) p.Value))
+        Assert.Contains("after", Ui(Function() Forms().Preferences1.ListViewP1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()))
     End Sub
 
     <Fact>

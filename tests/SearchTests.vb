@@ -49,6 +49,8 @@ Public Class SearchTests
 
     <Fact>
     Public Sub ContainsSearchListsEveryFieldThatHoldsThePhrase()
+        ' Clicking the Search tab again loads no second copy.
+        Ui(Sub() Raise(Forms().Form1.TabControl1, "OnClick", EventArgs.Empty))
         Assert.Equal({"Zeta", "Zeta Two"}, Search(1, "Zeta", False))
         Assert.Equal({"Zeta", "Zeta Two"}, Search(2, "zeta", False))
         Assert.Empty(Search(1, "nowhere", False))
