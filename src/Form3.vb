@@ -313,14 +313,14 @@ Public Class Form3
                         DeleteCategoryToolStripMenuItem.Enabled = True
                     End If
                 Else
-                    AddCategoryToolStripMenuItem.Enabled = True
+                    AddCategoryToolStripMenuItem.Enabled = xAccounts.Form1.Form3aBox1.Text <> "1" And xAccounts.Form1.Form3bBox1.Text <> "1"
                     DeleteCategoryToolStripMenuItem.Enabled = False
                     EditCategoryToolStripMenuItem.Enabled = False
                 End If
             Catch ex As Exception
             End Try
         Else
-            AddCategoryToolStripMenuItem.Enabled = True
+            AddCategoryToolStripMenuItem.Enabled = xAccounts.Form1.Form3aBox1.Text <> "1" And xAccounts.Form1.Form3bBox1.Text <> "1"
             DeleteCategoryToolStripMenuItem.Enabled = False
             EditCategoryToolStripMenuItem.Enabled = False
         End If

@@ -121,9 +121,9 @@ Public Class Form3a
         Dim nameOk As Integer
         Dim comboOk As Integer
         ' Add is enabled only for a name of at least three characters and a picture choice other
-        ' than index 0. This is checked every 250 ms.
+        ' than index 0 whose picture could be read. This is checked every 250 ms.
         If Len(NameBox3a.Text) >= 3 Then : nameOk = 1 : Else : nameOk = 0 : End If
-        If ComboBox1.SelectedIndex = 0 Then : comboOk = 0 : Else : comboOk = 1 : End If
+        If ComboBox1.SelectedIndex = 0 Or PathBox1.Text = "" Then : comboOk = 0 : Else : comboOk = 1 : End If
 
         If nameOk = 1 And comboOk = 1 Then
             AddButton3a.Enabled = True
@@ -195,6 +195,7 @@ Public Class Form3a
         End If
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+        If PictureBox3a.Image IsNot Nothing Then PictureBox3a.Image.Dispose()
         If ComboBox1.SelectedIndex = 0 Then
             PathBox1.Text = "" : TicksBox1.Text = "" : PictureBox3a.Image = Nothing
         ElseIf ComboBox1.SelectedIndex = 1 Then
@@ -209,7 +210,7 @@ Public Class Form3a
                 ' The image is copied into a new Bitmap and the loaded one is disposed, because
                 ' Image.FromFile keeps the file locked until its image is disposed.
                 Image1 = Image.FromFile(Path) : Image2 = New Bitmap(Image1) : Image1.Dispose()
-                PictureBox3a.Image = Rescale(Image2, 32, 32, Drawing2D.InterpolationMode.HighQualityBicubic)
+                PictureBox3a.Image = Rescale(Image2, 32, 32, Drawing2D.InterpolationMode.HighQualityBicubic) : Image2.Dispose()
                 If ComboBox1.SelectedIndex = 1 Then
                     PathBox1.Text = "000000"
                     TicksBox1.Text = "000000"
@@ -220,9 +221,9 @@ Public Class Form3a
                 End If
 
             Catch ex As Exception
-                ' Any failure to read the row or load the file leaves the preview empty instead of
-                ' raising an error.
-                PictureBox3a.Image = Nothing
+                ' Any failure to read the row or load the file leaves the preview, path and ticks
+                ' empty instead of raising an error.
+                PictureBox3a.Image = Nothing : PathBox1.Text = "" : TicksBox1.Text = ""
             End Try
         End If
     End Sub
@@ -255,6 +256,7 @@ Public Class Form3a
         grafix = Drawing.Graphics.FromImage(destination)
         grafix.InterpolationMode = Quality
         grafix.DrawImage(Source, toRec)
+        grafix.Dispose()
         Return destination
 
     End Function

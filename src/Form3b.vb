@@ -199,14 +199,14 @@ Public Class Form3b
             T1 = 0
         End If
         Dim T2 As Integer = 0
-        If ComboBox1.SelectedIndex = 0 Then
+        If ComboBox1.SelectedIndex = 0 Or PathBox1.Text = "" Then
             T2 = 0
         Else
             T2 = 1
         End If
 
         ' Update is enabled only when the new name has at least 3 characters and the chosen
-        ' picture is not the first entry. It is polled every 250 ms.
+        ' picture is not the first entry and could be read. It is polled every 250 ms.
         If T1 = 1 And T2 = 1 Then
             UpdateButton3a.Enabled = True
         Else
@@ -236,6 +236,7 @@ Public Class Form3b
                 Dim b As Bitmap = New Bitmap(i)
                 i.Dispose()
                 PictureBox3a.Image = Rescale(b, 32, 32)
+                b.Dispose()
                 If ComboBox1.SelectedIndex = 1 Then
                     PathBox1.Text = "000000"
                     TicksBox1.Text = "000000"
@@ -245,6 +246,8 @@ Public Class Form3b
                 End If
             Catch ex As Exception
                 PictureBox3a.Image = Nothing
+                PathBox1.Text = ""
+                TicksBox1.Text = ""
             End Try
         End If
     End Sub
@@ -278,6 +281,7 @@ Public Class Form3b
         Dim g As Graphics = Graphics.FromImage(bm)
         g.InterpolationMode = Quality
         g.DrawImage(Source, sizes)
+        g.Dispose()
         Return bm
     End Function
 

@@ -427,7 +427,7 @@ Public Class Form4
         End If
 
         If i = 1 And j = 1 Then
-            If CInt(NumBox1.Text) > 200 Then
+            If CDbl(NumBox1.Text) > 200 Then
                 NumBox1.Text = "200"
             End If
         Else
@@ -525,12 +525,13 @@ Public Class Form4
     Private Sub GenButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GenButton1.Click
 
         'Get password options
-        Dim i As Integer = NumBox1.Text
+        Dim i As Integer = Math.Min(CDbl(NumBox1.Text), Integer.MaxValue)
 
         Dim input As String
 
         ' The length conversion above sits outside the Try. GenButton1 is only enabled after
-        ' Timer6 has found NumBox1 numeric and not starting with 0.
+        ' Timer6 has found NumBox1 numeric and not starting with 0; a length past Integer.MaxValue,
+        ' such as "9e9", is read as Integer.MaxValue.
         Try
 
             If CheckBox9.Checked = False And CheckBox10.Checked = False Then

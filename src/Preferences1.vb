@@ -710,8 +710,11 @@ Public Class Preferences1
                     oldImage = Nothing
                     ' Every accepted format comes out as a JPEG that fits within 48 x 48. Border 0
                     ' means the frame adds no margin and only flattens the picture onto white.
-                    oldImage = Rescale(RectFrame(Image.FromFile(fi.FullName), 0), 48, 48, Drawing2D.InterpolationMode.HighQualityBicubic)
+                    Dim source As Image = Image.FromFile(fi.FullName), framed As Image = RectFrame(source, 0)
+                    oldImage = Rescale(framed, 48, 48, Drawing2D.InterpolationMode.HighQualityBicubic)
+                    source.Dispose() : framed.Dispose()
                     oldImage.Save(o, Drawing.Imaging.ImageFormat.Jpeg)
+                    oldImage.Dispose()
                     ' INITIALIZE VARIABLES FOR DATEGRIDE
                     Dim origin As New DateTime(1980, 1, 1, 0, 0, 0)
                     Dim start As New DateTime
@@ -781,6 +784,7 @@ Public Class Preferences1
         Graph.Clear(Color.White)
         Graph.InterpolationMode = Quality
         Graph.DrawImage(Source, OldSize)
+        Graph.Dispose() : OldImage.Dispose()
         Return NewImage
     End Function
     ''' <summary>
@@ -815,6 +819,7 @@ Public Class Preferences1
         Dim Graph As Graphics = Graphics.FromImage(NewImage)
         Graph.InterpolationMode = Quality
         Graph.DrawImage(Source, NewSize)
+        Graph.Dispose()
         Return NewImage
     End Function
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
@@ -915,6 +920,7 @@ Public Class Preferences1
                 fin = Image.FromFile(fname)
                 Dim imagefin As Bitmap = New Bitmap(fin)
                 fin.Dispose()
+                If PictureBoxC1.Image IsNot Nothing Then PictureBoxC1.Image.Dispose()
                 PictureBoxC1.Image = imagefin
             Catch exp As Exception
                 PictureBoxC1.Image = Nothing
@@ -987,6 +993,8 @@ Public Class Preferences1
         ResponseAddress = InputBox(prompt, Title, defltxt, -1, Form2.Top + 400)
         ' Display dialog at specified position.
         Me.TopMost = True
+        ' Cancel returns an empty string, and nothing is added.
+        If ResponseAddress = "" Then Exit Sub
         'validate address
         Dim validAddress1, validAddress2, validAddress3, acceptAddress As Integer
         If ResponseAddress.Contains("@") Then
@@ -1060,6 +1068,8 @@ Public Class Preferences1
             D = ListViewP2.Items(ListViewP2.SelectedItems(0).Index).SubItems(0).Text()
             ResponseAddress = InputBox(p, T, D, -1, Form2.Top + 400)
             Me.TopMost = True
+            ' Cancel returns an empty string, and the address is left as it was.
+            If ResponseAddress = "" Then Exit Sub
             ' START VALIDATE ADDRESS
             Dim validAccount1, validAccount2, validAccount3, acceptAccount As Integer
             If ResponseAddress.Contains("@") Then

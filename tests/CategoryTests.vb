@@ -83,6 +83,14 @@ Public Class CategoryTests
     <Fact>
     Public Sub ClosingAddOrEditLeavesTheCategoryListOpen()
         AddCategory("Kept Open")
+        ' While Add is open, Add stays off, with no category chosen too.
+        Ui(Sub()
+               Forms().Form3.ListView3.SelectedItems.Clear()
+               Forms().Form3.AddCategoryToolStripMenuItem.PerformClick()
+           End Sub)
+        Thread.Sleep(600)
+        Assert.False(Ui(Function() Forms().Form3.AddCategoryToolStripMenuItem.Enabled))
+        Ui(Sub() Forms().Form3a.Close())
         Pick("Kept Open")
         WaitFor(Function() Forms().Form3.EditCategoryToolStripMenuItem.Enabled)
         Dim flags As String() = Ui(Function()

@@ -38,6 +38,13 @@ Public Class DiceTests
         ' A length past the pool gives the whole pool, shuffled.
         Pick({3}, "50")
         Assert.Equal("0123456789", New String(Generate(1)(0).OrderBy(Function(c) c).ToArray()))
+        ' So does a length past Integer.MaxValue, which Timer4 then cuts to 200.
+        Assert.Equal(10, Ui(Function()
+                                Forms().Form4.NumBox1.Text = "9e9"
+                                Return Generate(1)(0).Length
+                            End Function))
+        WaitFor(Function() Forms().Form4.NumBox1.Text = "200")
+        Assert.Equal("200", Ui(Function() Forms().Form4.NumBox1.Text))
     End Sub
 
     <Fact>

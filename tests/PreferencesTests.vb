@@ -79,6 +79,13 @@ Public Class PreferencesTests
         Ui(Sub() Forms().Preferences1.CheckBox10.Checked = True)
         Assert.Equal({"New e-mail address"}, Dialogs(Sub() Press(Forms().Preferences1.NewButtonE1), TypeIn("nobody"), Reply(DialogResult.No)))
         Assert.Contains("nobody", Addresses())
+        ' Cancel on either prompt adds or changes nothing.
+        Dim before As String() = Addresses()
+        Dialogs(Sub() Press(Forms().Preferences1.NewButtonE1), Reply(DialogResult.Cancel))
+        Pick(Ui(Function() Forms().Preferences1.ListViewP2), "nobody")
+        WaitFor(Function() Forms().Preferences1.EditButtonE1.Enabled)
+        Dialogs(Sub() Press(Forms().Preferences1.EditButtonE1), Reply(DialogResult.Cancel))
+        Assert.Equal(before, Addresses())
         Try
             Ui(Sub() xAccounts.B02_Read.set028 = "1")
             Pick(Ui(Function() Forms().Preferences1.ListViewP2), "nobody")
@@ -136,6 +143,18 @@ Public Class PreferencesTests
         Assert.False(File.Exists(saved))
         Assert.DoesNotContain("sample", Data("AppData3.xml").Root.DescendantsAndSelf("pName0").Select(Function(p) p.Value))
         Assert.Contains("after", Ui(Function() Forms().Preferences1.ListViewP1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()))
+        ' A picture whose file is gone gives no path, and Add stays off.
+        File.Delete(Data("AppData3.xml").Root.DescendantsAndSelf("CatPics").Last().Element("pName1").Value)
+        WaitFor(Function() Forms().Form3.AddCategoryToolStripMenuItem.Enabled)
+        Ui(Sub()
+               Forms().Form3.AddCategoryToolStripMenuItem.PerformClick()
+               Forms().Form3a.NameBox3a.Text = "Unpictured"
+               Forms().Form3a.ComboBox1.SelectedIndex = 1
+               Forms().Form3a.ComboBox1.SelectedIndex = Forms().Form3a.ComboBox1.Items.Count - 1
+           End Sub)
+        Thread.Sleep(600)
+        Assert.Equal({"", "False"}, Ui(Function() {Forms().Form3a.PathBox1.Text, CStr(Forms().Form3a.AddButton3a.Enabled)}))
+        Ui(Sub() Forms().Form3a.Close())
     End Sub
 
     <Fact>
