@@ -72,11 +72,12 @@ Module B02_Read
 
     Sub ReadSettings()
 
+        Dim reader As XmlReader = Nothing
         Try
             Dim textReader As New XmlTextReader(Form1.settingsxml0)
             ' With no resolver, no external DTD or entity is fetched while the file is parsed.
             textReader.XmlResolver = Nothing
-            Dim reader As XmlReader = textReader
+            reader = textReader
 
             While (reader.Read())
 
@@ -178,70 +179,70 @@ Module B02_Read
 
 
                         ' ReadInnerXml returns text still escaped, so Set14 to Set26 turn the five
-                        ' predefined XML entities back into characters. For example, "A&amp;B" is
-                        ' stored in set014 as "A&B".
+                        ' predefined XML entities back into characters, "&amp;" last. For example,
+                        ' "A&amp;B" is stored in set014 as "A&B", and "&amp;lt;" as "&lt;".
                         If reader.Name = "Set14" Then
-                            set014 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set014 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
                         If reader.Name = "Set15" Then
-                            set015 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set015 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
                         If reader.Name = "Set16" Then
-                            set016 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set016 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
                         If reader.Name = "Set17" Then
-                            set017 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set017 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
                         If reader.Name = "Set18" Then
-                            set018 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set018 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
                         If reader.Name = "Set19" Then
-                            set019 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set019 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
                         If reader.Name = "Set20" Then
-                            set020 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set020 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
                         If reader.Name = "Set21" Then
-                            set021 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set021 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
                         If reader.Name = "Set22" Then
-                            set022 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set022 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
                         If reader.Name = "Set23" Then
-                            set023 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set023 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
                         If reader.Name = "Set24" Then
-                            set024 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set024 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
                         If reader.Name = "Set25" Then
-                            set025 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set025 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
                         If reader.Name = "Set26" Then
-                            set026 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'")
+                            set026 = Replace(Replace(Replace(Replace(Replace(reader.ReadInnerXml, "&lt;", "<"), "&gt;", ">"), "&quot;", """"), "&apos;", "'"), "&amp;", "&")
                         End If
 
 
@@ -265,6 +266,7 @@ Module B02_Read
         Catch ex As System.Exception
             ' This catches a missing file, malformed XML and a failed CInt alike. Fields assigned
             ' before the failure keep their new values, and the rest stay unchanged.
+            If reader IsNot Nothing Then reader.Close()
             MsgBox("Application has encounted an error in reading its file.  Please relaunch it.")
         End Try
 

@@ -344,6 +344,7 @@ Partial Public Class Form1
         ' nSize keeps X and Y at 0, so the image is drawn from the top-left corner and fills the
         ' whole new bitmap.
         screen.DrawImage(Source, nSize)
+        screen.Dispose()
         Return newSource
     End Function
 

@@ -18,6 +18,7 @@ Partial Public Class Form1
             Else
                 CategoryImage = DataGridView3(2, CalIndex).Value
             End If
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             If CategoryImage = "000000" Then
                 PictureBox1.Image = My.Resources.DefaultPicture
             Else
@@ -232,6 +233,7 @@ Partial Public Class Form1
             saveDT = DataGridView0.DataSource
             saveDT.WriteXml(settingsxml2)
         Catch ex As Exception
+            MsgBox("An error has occurred writing application's file")
         End Try
     End Sub
 

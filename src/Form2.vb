@@ -64,6 +64,7 @@ Public Class Form2
             Dim saveDT As DataTable = Form1.DataGridView0.DataSource
             saveDT.WriteXml(Form1.settingsxml2)
         Catch ex As Exception
+            MsgBox("An error has occurred writing application's file")
         End Try
         ' Refreshes the filter, picture and count of the category Form1 shows.
         Form1.xToggle(Val(Form1.CatIndexBox1.Text))

@@ -99,8 +99,12 @@ Module Module1
             ' decrypted bytes.
             ReDim plainTextBytes(cipherTextBytes.Length)
 
-            Dim decryptedByteCount As Integer
-            decryptedByteCount = cryptoStream.Read(plainTextBytes, 0, plainTextBytes.Length)
+            Dim decryptedByteCount, readCount As Integer
+            ' A read may return fewer bytes than asked for, so reading goes on until the end.
+            Do
+                readCount = cryptoStream.Read(plainTextBytes, decryptedByteCount, plainTextBytes.Length - decryptedByteCount)
+                decryptedByteCount += readCount
+            Loop While readCount > 0
 
             memoryStream.Close()
             cryptoStream.Close()

@@ -90,6 +90,18 @@ Public Class AccountTests
            End Sub)
         Assert.False(Ui(Function() Forms().Form1.TextBox03.Enabled Or Forms().Form1.SaveButton1.Enabled))
         Assert.Equal("new-pw", Plain(Record("Mail Box 2").Element("aPassword").Value))
+        ' A file that cannot be written is reported.
+        Dim accounts As String = Path.Combine(DataFolder, "AppData1.xml")
+        File.Move(accounts, accounts & ".kept")
+        Directory.CreateDirectory(accounts)
+        Try
+            WaitFor(Function() Forms().Form1.EditButton1.Enabled)
+            Ui(Sub() Forms().Form1.EditButton1.PerformClick())
+            Assert.NotNull(Dialog(Sub() Forms().Form1.SaveButton1.PerformClick(), Reply(DialogResult.OK)))
+        Finally
+            Directory.Delete(accounts)
+            File.Move(accounts & ".kept", accounts)
+        End Try
     End Sub
 
     <Fact>

@@ -32,6 +32,7 @@ Public Class PreferencesTests
                    .CheckBox02.Checked = True
                    Press(.EditButtonD1)
                    .TextBoxD2.Text = "Login & name: "
+                   .TextBoxD3.Text = "Pass &lt;: "
                    .TextBoxD12.Text = ""
                    .OK_Button.PerformClick()
                End With
@@ -46,7 +47,7 @@ Public Class PreferencesTests
            End Sub)
         NextStart()
         ' An emptied name reads back empty, so the default label shows.
-        Assert.Equal({"Login & name: ", "Login & name: ", "Title: ", "Notes: "}, Ui(Function() {Forms().Form1.Label2.Text, Forms().Form1.LabelS2.Text, Forms().Form1.Label1.Text, Forms().Form1.Label12.Text}))
+        Assert.Equal({"Login & name: ", "Login & name: ", "Title: ", "Notes: ", "Pass &lt;: "}, Ui(Function() {Forms().Form1.Label2.Text, Forms().Form1.LabelS2.Text, Forms().Form1.Label1.Text, Forms().Form1.Label12.Text, Forms().Form1.Label3.Text}))
     End Sub
 
     <Fact>
