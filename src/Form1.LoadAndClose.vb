@@ -34,19 +34,19 @@ Partial Public Class Form1
         'II. CREATE XML FILES
 
         'Create settings0 xml file if it doesn't exist
-        Call B01_Settings.CreateSettings()
+        Call Settings.CreateSettings()
 
         'Create settings2 xml file if it doesn't exist
-        Call B03_Settings2.CreateSettings2()
+        Call Settings2.CreateSettings2()
 
         'Create settings3 xml file if it doesn't exist
-        Call B04_Settings3.CreateSettings3()
+        Call Settings3.CreateSettings3()
 
         'Create settings4 xml file if it doesn't exist
-        Call B05_Settings4.CreateSettings4()
+        Call Settings4.CreateSettings4()
 
         'Create settings5 xml file if it doesn't exist
-        Call B06_Settings5.CreateSettings5()
+        Call Settings5.CreateSettings5()
         '-----------------------------------------------------------------
 
         'III. LOAD XML FILES
@@ -55,11 +55,11 @@ Partial Public Class Form1
         Me.Text = AppTitle
 
         'Load settings file
-        Call B02_Read.ReadSettings()
+        Call Read.ReadSettings()
         ' ReadSettings has to run before set0a and set0b are read, or they hold whatever they held
         ' before it ran.
-        Me.Left = B02_Read.set0a
-        Me.Top = B02_Read.set0b
+        Me.Left = Read.set0a
+        Me.Top = Read.set0b
 
 
         ' Round-tripping through a culture-formatted string drops the fraction of a second, so
@@ -149,14 +149,14 @@ Partial Public Class Form1
 
 
         'Decide CheckBoxes
-        If B02_Read.set007 = 1 Then
+        If Read.set007 = 1 Then
             CheckBoxB02.Checked = True
             CheckBoxB02s.Checked = True
         Else
             CheckBoxB02.Checked = False
             CheckBoxB02s.Checked = False
         End If
-        If B02_Read.set008 = 1 Then
+        If Read.set008 = 1 Then
             CheckBoxB03.Checked = True
             CheckBoxB03s.Checked = True
         Else
@@ -201,102 +201,102 @@ Partial Public Class Form1
 
 
         'Change the texts of column headers
-        If B02_Read.set014 = "" Or B02_Read.set014 = "0" Then
+        If Read.set014 = "" Or Read.set014 = "0" Then
             ' Each field has a pair of labels, LabelN and LabelSN, and both always get the same
             ' text.
             Label1.Text = "Title: "
             LabelS1.Text = "Title: "
         Else
-            Label1.Text = B02_Read.set014
-            LabelS1.Text = B02_Read.set014
+            Label1.Text = Read.set014
+            LabelS1.Text = Read.set014
         End If
 
-        If B02_Read.set015 = "" Or B02_Read.set015 = "0" Then
+        If Read.set015 = "" Or Read.set015 = "0" Then
             Label2.Text = "Username: "
             LabelS2.Text = "Username: "
         Else
-            Label2.Text = B02_Read.set015
-            LabelS2.Text = B02_Read.set015
+            Label2.Text = Read.set015
+            LabelS2.Text = Read.set015
         End If
 
-        If B02_Read.set016 = "" Or B02_Read.set016 = "0" Then
+        If Read.set016 = "" Or Read.set016 = "0" Then
             Label3.Text = "Password: "
             LabelS3.Text = "Password: "
         Else
-            Label3.Text = B02_Read.set016
-            LabelS3.Text = B02_Read.set016
+            Label3.Text = Read.set016
+            LabelS3.Text = Read.set016
         End If
 
-        If B02_Read.set017 = "" Or B02_Read.set017 = "0" Then
+        If Read.set017 = "" Or Read.set017 = "0" Then
             Label4.Text = "Email address: "
             LabelS4.Text = "Email address: "
         Else
-            Label4.Text = B02_Read.set017
-            LabelS4.Text = B02_Read.set017
+            Label4.Text = Read.set017
+            LabelS4.Text = Read.set017
         End If
 
-        If B02_Read.set018 = "" Or B02_Read.set018 = "0" Then
+        If Read.set018 = "" Or Read.set018 = "0" Then
             Label5.Text = "Web site: "
             LabelS5.Text = "Web site: "
         Else
-            Label5.Text = B02_Read.set018
-            LabelS5.Text = B02_Read.set018
+            Label5.Text = Read.set018
+            LabelS5.Text = Read.set018
         End If
 
-        If B02_Read.set019 = "" Or B02_Read.set019 = "0" Then
+        If Read.set019 = "" Or Read.set019 = "0" Then
             Label6.Text = "Creation date: "
             LabelS6.Text = "Creation date: "
         Else
-            Label6.Text = B02_Read.set019
-            LabelS6.Text = B02_Read.set019
+            Label6.Text = Read.set019
+            LabelS6.Text = Read.set019
         End If
 
-        If B02_Read.set020 = "" Or B02_Read.set020 = "0" Then
+        If Read.set020 = "" Or Read.set020 = "0" Then
             Label7.Text = "Untitled 1: "
             LabelS7.Text = "Untitled 1: "
         Else
-            Label7.Text = B02_Read.set020
-            LabelS7.Text = B02_Read.set020
+            Label7.Text = Read.set020
+            LabelS7.Text = Read.set020
         End If
 
-        If B02_Read.set021 = "" Or B02_Read.set021 = "0" Then
+        If Read.set021 = "" Or Read.set021 = "0" Then
             Label8.Text = "Untitled 2: "
             LabelS8.Text = "Untitled 2: "
         Else
-            Label8.Text = B02_Read.set021
-            LabelS8.Text = B02_Read.set021
+            Label8.Text = Read.set021
+            LabelS8.Text = Read.set021
         End If
 
-        If B02_Read.set022 = "" Or B02_Read.set022 = "0" Then
+        If Read.set022 = "" Or Read.set022 = "0" Then
             Label9.Text = "Untitled 3: "
             LabelS9.Text = "Untitled 3: "
         Else
-            Label9.Text = B02_Read.set022
-            LabelS9.Text = B02_Read.set022
+            Label9.Text = Read.set022
+            LabelS9.Text = Read.set022
         End If
 
-        If B02_Read.set023 = "" Or B02_Read.set023 = "0" Then
+        If Read.set023 = "" Or Read.set023 = "0" Then
             Label10.Text = "Untitled 4: "
             LabelS10.Text = "Untitled 4: "
         Else
-            Label10.Text = B02_Read.set023
-            LabelS10.Text = B02_Read.set023
+            Label10.Text = Read.set023
+            LabelS10.Text = Read.set023
         End If
 
-        If B02_Read.set024 = "" Or B02_Read.set024 = "0" Then
+        If Read.set024 = "" Or Read.set024 = "0" Then
             Label11.Text = "Untitled 5: "
             LabelS11.Text = "Untitled 5: "
         Else
-            Label11.Text = B02_Read.set024
-            LabelS11.Text = B02_Read.set024
+            Label11.Text = Read.set024
+            LabelS11.Text = Read.set024
         End If
 
-        If B02_Read.set025 = "" Or B02_Read.set025 = "0" Then
+        If Read.set025 = "" Or Read.set025 = "0" Then
             Label12.Text = "Notes: "
             LabelS12.Text = "Notes: "
         Else
-            Label12.Text = B02_Read.set025
-            LabelS12.Text = B02_Read.set025
+            Label12.Text = Read.set025
+            LabelS12.Text = Read.set025
         End If
 
 

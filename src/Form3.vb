@@ -344,7 +344,7 @@ Public Class Form3
                 Exit Sub
             End If
             ' When set012 is "1", deletion goes ahead without asking.
-            If B02_Read.set012 <> "1" Then
+            If Read.set012 <> "1" Then
                 Dim result As [DialogResult] = MessageBox.Show("Delete " & CStr(xAccounts.Form1.DataGridView3.Item(0, ListView3.SelectedItems(0).Index).Value) & "?  If you choose 'Yes,' all accounts under this category will be deleted.", "Confirm Closing", MessageBoxButtons.YesNo)
                 If result = DialogResult.No Then
                     doit3 = 0

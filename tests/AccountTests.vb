@@ -136,13 +136,13 @@ Public Class AccountTests
         Assert.True(Ui(Function() Forms().Form1.masterbuttons))
         Try
             Ui(Sub()
-                   xAccounts.B02_Read.set011 = "1"
+                   xAccounts.Read.set011 = "1"
                    Forms().Form1.NewButton1.PerformClick()
                End Sub)
             Assert.Null(Dialog(Sub() Forms().Form2.CancelButton1.PerformClick(), Reply(DialogResult.No)))
             Assert.Equal("0", Ui(Function() Forms().Form1.Form2Box1.Text))
         Finally
-            Ui(Sub() xAccounts.B02_Read.set011 = "0")
+            Ui(Sub() xAccounts.Read.set011 = "0")
         End Try
     End Sub
 
@@ -158,14 +158,14 @@ Public Class AccountTests
         Assert.Equal({True, False}, hidden)
         Try
             hidden = Ui(Function()
-                            xAccounts.B02_Read.set007 = "1"
+                            xAccounts.Read.set007 = "1"
                             Forms().Form1.NewButton1.PerformClick()
                             Return {Forms().Form2.TextBox02.UseSystemPasswordChar, Forms().Form2.TextBox03.UseSystemPasswordChar}
                         End Function)
             Assert.Equal({True, False}, hidden)
         Finally
             Ui(Sub()
-                   xAccounts.B02_Read.set007 = "0"
+                   xAccounts.Read.set007 = "0"
                    Forms().Form1.CheckBoxB02.Checked = False
                End Sub)
             Dialog(Sub() Forms().Form2.CancelButton1.PerformClick(), Reply(DialogResult.Yes))

@@ -66,12 +66,12 @@ Public Class CategoryTests
         Assert.Equal("Confirm Closing", Dialog(Sub() Forms().Form3.DeleteCategoryToolStripMenuItem.PerformClick(), Reply(DialogResult.No)))
         Assert.Contains("Games", Categories())
         Try
-            Ui(Sub() xAccounts.B02_Read.set012 = "1")
+            Ui(Sub() xAccounts.Read.set012 = "1")
             Pick("Games")
             WaitFor(Function() Forms().Form3.DeleteCategoryToolStripMenuItem.Enabled)
             Assert.Null(Dialog(Sub() Forms().Form3.DeleteCategoryToolStripMenuItem.PerformClick(), Reply(DialogResult.No)))
         Finally
-            Ui(Sub() xAccounts.B02_Read.set012 = "0")
+            Ui(Sub() xAccounts.Read.set012 = "0")
         End Try
         Assert.DoesNotContain("Games", Categories())
         Assert.Null(Record("Game One"))

@@ -17,12 +17,12 @@ Public Class MenuTests
     Public Sub HelpItemsAskUnlessSet01()
         Assert.Equal("prompt", Dialog(Sub() Forms().Form1.UsersGuideToolStripMenuItem.PerformClick(), Reply(DialogResult.No)))
         Try
-            Ui(Sub() xAccounts.B02_Read.set001 = "1")
+            Ui(Sub() xAccounts.Read.set001 = "1")
             ' Without the prompt the item goes straight to Process.Start, which finds no browser under Mono.
             Dim failure As Exception = Xunit.Record.Exception(Sub() Dialog(Sub() Forms().Form1.SupportToolStripMenuItem.PerformClick(), Reply(DialogResult.No)))
             Assert.IsType(Of ComponentModel.Win32Exception)(failure.GetBaseException())
         Finally
-            Ui(Sub() xAccounts.B02_Read.set001 = "0")
+            Ui(Sub() xAccounts.Read.set001 = "0")
         End Try
     End Sub
 

@@ -41,7 +41,7 @@ Public Class PreferencesTests
         Assert.Equal("1", settings.Element("Set05").Value)
         Assert.Equal("Login & name: ", settings.Element("Set15").Value)
         Assert.Equal("Title: ", settings.Element("Set14").Value)
-        Assert.Equal("1", xAccounts.B02_Read.set005)
+        Assert.Equal("1", xAccounts.Read.set005)
         Ui(Sub()
                If Forms().Form1.Form3Box1.Text = "1" Then Forms().Form3.Close()
            End Sub)
@@ -88,14 +88,14 @@ Public Class PreferencesTests
         Dialogs(Sub() Press(Forms().Preferences1.EditButtonE1), Reply(DialogResult.Cancel))
         Assert.Equal(before, Addresses())
         Try
-            Ui(Sub() xAccounts.B02_Read.set028 = "1")
+            Ui(Sub() xAccounts.Read.set028 = "1")
             Pick(Ui(Function() Forms().Preferences1.ListViewP2), "nobody")
             WaitFor(Function() Forms().Preferences1.DelButtonE1.Enabled)
             Assert.Null(Dialog(Sub() Press(Forms().Preferences1.DelButtonE1), Reply(DialogResult.No)))
             Assert.DoesNotContain("nobody", Addresses())
         Finally
             Ui(Sub()
-                   xAccounts.B02_Read.set028 = "0"
+                   xAccounts.Read.set028 = "0"
                    Forms().Preferences1.CheckBox10.Checked = False
                End Sub)
         End Try

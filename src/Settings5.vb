@@ -1,4 +1,4 @@
-Module B06_Settings5
+Module Settings5
     ''' <summary>
     ''' Points Form1.settingsxml5 at AppData4.xml and creates it with a single default e-mail record
     ''' only if absent.

@@ -4,7 +4,7 @@ Imports System.Xml
 ''' field whose element is missing from the file keeps its earlier value, which is Nothing if
 ''' nothing else assigned it.
 ''' </summary>
-Module B02_Read
+Module Read
 
     ''' <summary>
     ''' Window position and size. set0b and set0d pass through CInt, so they hold plain integer

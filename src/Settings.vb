@@ -3,7 +3,7 @@ Imports System.Xml
 ''' <summary>
 ''' Holds the first-run setup for the per-user settings file.
 ''' </summary>
-Module B01_Settings
+Module Settings
     ''' <summary>
     ''' Creates Settings.xml with default values on first run and always sets Form1.settingsxml0 to
     ''' its path. It never overwrites or merges into an existing file.

@@ -1,4 +1,4 @@
-Module B03_Settings2
+Module Settings2
     ''' <summary>
     ''' Points Form1.settingsxml2 at AppData1.xml and writes a one-record template only when that
     ''' file is absent. An existing file is never rewritten or checked.

@@ -1,4 +1,4 @@
-Module B05_Settings4
+Module Settings4
     ''' <summary>
     ''' Points Form1.settingsxml4 at AppData3.xml and writes one default picture record when the
     ''' file does not exist yet. An existing file is left alone.

@@ -1,4 +1,4 @@
-Module B04_Settings3
+Module Settings3
     ''' <summary>
     ''' Points Form1.settingsxml3 at AppData2.xml and creates it with a single default category only
     ''' if the file is missing.
