@@ -3,20 +3,20 @@ Imports System.Xml
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Sub xToggle(ByVal CalIndex As Integer)
+    Sub xToggle(ByVal CatIndex As Integer)
         Try
-            Dim CatValue As String = DataGridView3(1, CalIndex).Value
+            Dim CatValue As String = DataGridView3(1, CatIndex).Value
             Dim RowCount As Integer
             Dim xView As DataView
             xView = myData0.Tables(0).DefaultView
             xView.RowFilter = "aCategory = '" & Replace(CatValue, "'", "''") & "'"
-            Dim CategoryName As String = DataGridView3(0, CalIndex).Value
+            Dim CategoryName As String = DataGridView3(0, CatIndex).Value
             CategoryBox1.Text = CategoryName
             Dim CategoryImage As String
-            If CalIndex = 0 Then
+            If CatIndex = 0 Then
                 CategoryImage = "000000"
             Else
-                CategoryImage = DataGridView3(2, CalIndex).Value
+                CategoryImage = DataGridView3(2, CatIndex).Value
             End If
             If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             If CategoryImage = "000000" Then

@@ -331,19 +331,19 @@ Partial Public Class Form1
     ''' as every resize.
     ''' </summary>
     Private Sub Form1_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
-        Dim xmlColumns As XmlDocument = New XmlDocument()
-        xmlColumns.PreserveWhitespace = True 'an emptied SetNN stays empty
+        Dim settingsxml As XmlDocument = New XmlDocument()
+        settingsxml.PreserveWhitespace = True 'an emptied SetNN stays empty
 
         Try
             ' If WinWidth or WinHeight is absent, the node is Nothing and the assignment throws;
             ' the general Catch swallows that, so nothing is saved and no message appears.
-            xmlColumns.Load(settingsxml0)
-            Dim notWidth As XmlNode = xmlColumns.SelectSingleNode("Data/WinWidth")
-            Dim notHeight As XmlNode = xmlColumns.SelectSingleNode("Data/WinHeight")
+            settingsxml.Load(settingsxml0)
+            Dim nodeWidth As XmlNode = settingsxml.SelectSingleNode("Data/WinWidth")
+            Dim nodeHeight As XmlNode = settingsxml.SelectSingleNode("Data/WinHeight")
             ' Width and Height are Integers, converted implicitly to their decimal text.
-            notWidth.InnerText = Me.Width
-            notHeight.InnerText = Me.Height
-            xmlColumns.Save(settingsxml0)
+            nodeWidth.InnerText = Me.Width
+            nodeHeight.InnerText = Me.Height
+            settingsxml.Save(settingsxml0)
         Catch ex1 As FileNotFoundException
             MsgBox("Application has encountered an error in reading its file")
         Catch ex As Exception

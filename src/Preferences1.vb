@@ -1037,10 +1037,10 @@ Public Class Preferences1
             ' record time at which time it is entered 
             Form1.DataGridView5.DataSource.Rows.Add(ResponseAddress, ResponseDate, "0", "0", "0")
             ' WRITE TO XML FILE
-            Dim dummtable1 As New DataTable
+            Dim dummytable As New DataTable
             Form1.DataGridView5.EndEdit()
-            dummtable1 = DirectCast(Form1.DataGridView5.DataSource, DataTable)
-            dummtable1.WriteXml(Form1.settingsxml5)
+            dummytable = DirectCast(Form1.DataGridView5.DataSource, DataTable)
+            dummytable.WriteXml(Form1.settingsxml5)
             ' OUTSOURCE: LOAD DATA GRID COLUMNS TO LIST VIEW
             ListViewP2.Items.Clear()
             Dim i2 As Integer
@@ -1115,10 +1115,10 @@ Public Class Preferences1
                 Form1.DataGridView5.Item(3, v).Value = ""
                 Form1.DataGridView5.Item(4, v).Value = ""
                 ' WRITE TO XML FILE
-                Dim dummtable1 As New DataTable
+                Dim dummytable As New DataTable
                 Form1.DataGridView5.EndEdit()
-                dummtable1 = DirectCast(Form1.DataGridView5.DataSource, DataTable)
-                dummtable1.WriteXml(Form1.settingsxml5)
+                dummytable = DirectCast(Form1.DataGridView5.DataSource, DataTable)
+                dummytable.WriteXml(Form1.settingsxml5)
                 ' OUTSOURCE: LOAD DATA GRID COLUMNS TO LIST VIEW
                 ListViewP2.Items.Clear()
                 Dim ii As Integer
@@ -1157,10 +1157,10 @@ Public Class Preferences1
                 ds1.Rows.RemoveAt(ListViewP2.SelectedItems(0).Index + 1)
                 ds1.AcceptChanges() 'Mono drops two grid rows for one removal: reload them
                 ' UPDATE SOURCE
-                Dim dummtable As New DataTable
+                Dim dummytable As New DataTable
                 Form1.DataGridView5.EndEdit()
-                dummtable = DirectCast(Form1.DataGridView5.DataSource, DataTable)
-                dummtable.WriteXml(Form1.settingsxml5)
+                dummytable = DirectCast(Form1.DataGridView5.DataSource, DataTable)
+                dummytable.WriteXml(Form1.settingsxml5)
                 ' UPDATE LIST VIEW
                 ListViewP2.Items.Clear()
                 Dim ip As Integer

@@ -6,7 +6,7 @@ Module Settings2
     Sub CreateSettings2()
 
         Dim xmlsettings As System.Xml.XmlWriterSettings
-        Dim xmlwritersettings As System.Xml.XmlWriter
+        Dim xmlwriter As System.Xml.XmlWriter
         ' The path is ApplicationData\CompanyFolder\AppFolder\AppData1.xml. That folder must
         ' already exist, or XmlWriter.Create throws. There is no Try here, so the error reaches
         ' the caller.
@@ -18,8 +18,8 @@ Module Settings2
             ' write the default document
             xmlsettings = New System.Xml.XmlWriterSettings
             xmlsettings.Indent = True
-            xmlwritersettings = System.Xml.XmlWriter.Create(Form1.settingsxml2, xmlsettings)
-            With xmlwritersettings
+            xmlwriter = System.Xml.XmlWriter.Create(Form1.settingsxml2, xmlsettings)
+            With xmlwriter
                 .WriteStartDocument()
                 .WriteComment("Account settings")
                 .WriteStartElement("AppData1")

@@ -6,7 +6,7 @@ Module Settings3
     Sub CreateSettings3()
 
         Dim xmlsettings As System.Xml.XmlWriterSettings
-        Dim xmlwritersettings As System.Xml.XmlWriter
+        Dim xmlwriter As System.Xml.XmlWriter
         Form1.settingsxml3 = System.IO.Path.GetFullPath(System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & Form1.CompanyFolder & "\" & Form1.AppFolder & "\AppData2.xml")
         If System.IO.File.Exists(Form1.settingsxml3) Then
             ' relax
@@ -14,8 +14,8 @@ Module Settings3
             ' write the default document
             xmlsettings = New System.Xml.XmlWriterSettings
             xmlsettings.Indent = True
-            xmlwritersettings = System.Xml.XmlWriter.Create(Form1.settingsxml3, xmlsettings)
-            With xmlwritersettings
+            xmlwriter = System.Xml.XmlWriter.Create(Form1.settingsxml3, xmlsettings)
+            With xmlwriter
                 .WriteStartDocument()
                 .WriteComment("Categories")
                 ' The root holds one category record, with the name "Default category" and

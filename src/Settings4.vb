@@ -6,7 +6,7 @@ Module Settings4
     Sub CreateSettings4()
 
         Dim xmlsettings As System.Xml.XmlWriterSettings
-        Dim xmlwritersettings As System.Xml.XmlWriter
+        Dim xmlwriter As System.Xml.XmlWriter
         Form1.settingsxml4 = System.IO.Path.GetFullPath(System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & Form1.CompanyFolder & "\" & Form1.AppFolder & "\AppData3.xml")
         If System.IO.File.Exists(Form1.settingsxml4) Then
             ' relax
@@ -14,8 +14,8 @@ Module Settings4
             ' write the default document
             xmlsettings = New System.Xml.XmlWriterSettings
             xmlsettings.Indent = True
-            xmlwritersettings = System.Xml.XmlWriter.Create(Form1.settingsxml4, xmlsettings)
-            With xmlwritersettings
+            xmlwriter = System.Xml.XmlWriter.Create(Form1.settingsxml4, xmlsettings)
+            With xmlwriter
                 .WriteStartDocument()
                 .WriteComment("Category pictures")
                 .WriteStartElement("CatPics")

@@ -6,7 +6,7 @@ Module Settings5
     Sub CreateSettings5()
 
         Dim xmlsettings As System.Xml.XmlWriterSettings
-        Dim xmlwritersettings As System.Xml.XmlWriter
+        Dim xmlwriter As System.Xml.XmlWriter
         Form1.settingsxml5 = System.IO.Path.GetFullPath(System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & Form1.CompanyFolder & "\" & Form1.AppFolder & "\AppData4.xml")
         If System.IO.File.Exists(Form1.settingsxml5) Then
             ' relax
@@ -14,8 +14,8 @@ Module Settings5
             ' write the default document
             xmlsettings = New System.Xml.XmlWriterSettings
             xmlsettings.Indent = True
-            xmlwritersettings = System.Xml.XmlWriter.Create(Form1.settingsxml5, xmlsettings)
-            With xmlwritersettings
+            xmlwriter = System.Xml.XmlWriter.Create(Form1.settingsxml5, xmlsettings)
+            With xmlwriter
                 .WriteStartDocument()
                 .WriteComment("Email addresses")
                 .WriteStartElement("EmailData")
