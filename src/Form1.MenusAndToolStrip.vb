@@ -456,7 +456,7 @@ Partial Public Class Form1
                 For Each row In DataGridView0.SelectedRows
                     CType(row.DataBoundItem, DataRowView).Delete()
                 Next row
-                Dim tempdatatable1 = CType(DataGridView0.DataSource, DataTable)
+                Dim tempdatatable1 As DataTable
                 DataGridView0.EndEdit()
                 tempdatatable1 = CType(DataGridView0.DataSource, DataTable)
                 ' The table is written after the removals so the saved file matches the grid. Any

@@ -361,7 +361,7 @@ Public Class Form3
                 For row10 As Integer = xAccounts.Form1.DataGridView0.RowCount - 1 To 0 Step -1
                     CType(xAccounts.Form1.DataGridView0.Rows(row10).DataBoundItem, DataRowView).Delete()
                 Next
-                Dim DT24 As DataTable = DirectCast(xAccounts.Form1.DataGridView0.DataSource, DataTable)
+                Dim DT24 As DataTable
                 xAccounts.Form1.DataGridView0.EndEdit()
                 DT24 = DirectCast(xAccounts.Form1.DataGridView0.DataSource, DataTable)
                 ' The accounts file is written before the category row is removed, so both XML
@@ -371,7 +371,7 @@ Public Class Form3
                 ' DataGridView3 keeps the row order copied into the list in Form3_Load.
                 DT14.Rows.RemoveAt(ListView3.SelectedItems(0).Index) 'delete row in DataGridView3
                 DT14.AcceptChanges() 'Mono drops two grid rows for one removal: reload them
-                Dim DT34 As New DataTable
+                Dim DT34 As DataTable
                 xAccounts.Form1.DataGridView3.EndEdit()
                 DT34 = DirectCast(xAccounts.Form1.DataGridView3.DataSource, DataTable)
                 DT34.WriteXml(xAccounts.Form1.settingsxml3)

@@ -162,7 +162,7 @@ Public Class Form3a
         End If
 
 
-        Dim dt3 As New DataTable
+        Dim dt3 As DataTable
 
         ' Pending grid edits are committed first, so the file written below includes them.
         Form1.DataGridView3.EndEdit()

@@ -294,7 +294,7 @@ Public Class Form3b
         Form1.DataGridView3.Item(4, CInt(IndexBox3.Text)).Value = "0"
         Form1.DataGridView3.Item(5, CInt(IndexBox3.Text)).Value = "0"
 
-        Dim dt As New DataTable
+        Dim dt As DataTable
         ' EndEdit commits any pending cell edit, so the XML written below includes it.
         Form1.DataGridView3.EndEdit()
         ' The grid's DataSource must be a DataTable for this cast and the WriteXml call to work.

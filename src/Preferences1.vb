@@ -727,7 +727,7 @@ Public Class Preferences1
                     ' WRITE TO DATA GRID VIEW 4
                     Form1.DataGridView4.DataSource.Rows.Add(Path.GetFileNameWithoutExtension(fi.Name), o, num, on1, "0", "0", "0")
                     ' WRITE TO XML FILE
-                    Dim dummytable As New DataTable
+                    Dim dummytable As DataTable
                     Form1.DataGridView4.EndEdit()
                     dummytable = DirectCast(Form1.DataGridView4.DataSource, DataTable)
                     ' The XML file is rewritten after each image, so images saved before a later
@@ -882,7 +882,7 @@ Public Class Preferences1
                 ds3.Rows.RemoveAt(ListViewP1.SelectedItems(0).Index + 1)
                 ds3.AcceptChanges() 'Mono drops two grid rows for one removal: reload them
                 ' UPDATE SOURCE
-                Dim dummytable As New DataTable
+                Dim dummytable As DataTable
                 Form1.DataGridView4.EndEdit()
                 dummytable = DirectCast(Form1.DataGridView4.DataSource, DataTable)
                 dummytable.WriteXml(Form1.settingsxml4)
@@ -1037,7 +1037,7 @@ Public Class Preferences1
             ' record time at which time it is entered 
             Form1.DataGridView5.DataSource.Rows.Add(ResponseAddress, ResponseDate, "0", "0", "0")
             ' WRITE TO XML FILE
-            Dim dummytable As New DataTable
+            Dim dummytable As DataTable
             Form1.DataGridView5.EndEdit()
             dummytable = DirectCast(Form1.DataGridView5.DataSource, DataTable)
             dummytable.WriteXml(Form1.settingsxml5)
@@ -1115,7 +1115,7 @@ Public Class Preferences1
                 Form1.DataGridView5.Item(3, v).Value = ""
                 Form1.DataGridView5.Item(4, v).Value = ""
                 ' WRITE TO XML FILE
-                Dim dummytable As New DataTable
+                Dim dummytable As DataTable
                 Form1.DataGridView5.EndEdit()
                 dummytable = DirectCast(Form1.DataGridView5.DataSource, DataTable)
                 dummytable.WriteXml(Form1.settingsxml5)
@@ -1157,7 +1157,7 @@ Public Class Preferences1
                 ds1.Rows.RemoveAt(ListViewP2.SelectedItems(0).Index + 1)
                 ds1.AcceptChanges() 'Mono drops two grid rows for one removal: reload them
                 ' UPDATE SOURCE
-                Dim dummytable As New DataTable
+                Dim dummytable As DataTable
                 Form1.DataGridView5.EndEdit()
                 dummytable = DirectCast(Form1.DataGridView5.DataSource, DataTable)
                 dummytable.WriteXml(Form1.settingsxml5)
