@@ -5,12 +5,12 @@ Module StringModule1
     ''' absent it returns "". An n past the last field throws.
     ''' </summary>
     Function NthField(ByVal o As String, ByVal s As String, ByVal n As Integer) As String
-        Dim blarg() As String
+        Dim fields() As String
         Dim r As String
 
-        blarg = Split(o, s)
+        fields = Split(o, s)
         If InStr(o, s) = 0 Then Return ("")
-        r = blarg(n - 1)
+        r = fields(n - 1)
         Return r
     End Function
     ''' <summary>
@@ -23,16 +23,16 @@ Module StringModule1
         Return c
     End Function
     Function ShuffleString(ByVal input As String) As String
-        Dim as_Discard As String = ""
+        Dim shuffled As String = ""
 
         ' Each pass moves one random character, so the result is a rearrangement of the input.
         While input.Length > 0
             Dim position As Integer = ran.Next(0, input.Length)
-            as_Discard = as_Discard & input.Substring(position, 1)
+            shuffled = shuffled & input.Substring(position, 1)
             input = input.Remove(position, 1)
         End While
 
-        Return as_Discard
+        Return shuffled
     End Function
     Function IsInteger(ByVal t As String) As Boolean
         Dim dot As String = "."
